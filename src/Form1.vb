@@ -43,4 +43,24 @@ Partial Friend Class Form1
 	''' </summary>
 	Private Botn1arry() As System.Windows.Forms.Button
 
+	Public Shared Property DefInstance() As Form1
+		Get
+			If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+				m_InitializingDefInstance = True
+				m_vb6FormDefInstance = New Form1()
+				m_InitializingDefInstance = False
+			End If
+			DefInstance = m_vb6FormDefInstance
+		End Get
+		Set(ByVal Value As Form1)
+			m_vb6FormDefInstance = Value
+		End Set
+	End Property
+
+	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		windir = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+		mydir = windir & System.IO.Path.DirectorySeparatorChar
+		form2obj = New Form2()
+	End Sub
+
 End Class

@@ -150,7 +150,7 @@ Partial Friend Class Form2
 	Friend WithEvents JPG20 As System.Windows.Forms.MenuItem
 	Friend WithEvents JPGQUALTY As System.Windows.Forms.MenuItem
 	Friend WithEvents Verdisp As System.Windows.Forms.MenuItem
-	Friend WithEvents verdsp_Renamed As System.Windows.Forms.MenuItem
+	Friend WithEvents verdsp As System.Windows.Forms.MenuItem
 	''' <summary>
 	''' MainMenu and MenuItem are the older Windows Forms menu classes and do not mix with MenuStrip
 	''' items.
@@ -179,6 +179,33 @@ Partial Friend Class Form2
 	''' Also Shared, so this flag is one value across all instances rather than one per form.
 	''' </summary>
 	Private Shared m_InitializingDefInstance As Boolean
+	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+		MyBase.New()
+		If m_vb6FormDefInstance Is Nothing Then
+			If m_InitializingDefInstance Then
+				m_vb6FormDefInstance = Me
+			Else
+				Try
+					'For the start-up form, the first instance created is the default instance.
+					If System.Reflection.Assembly.GetExecutingAssembly().EntryPoint.DeclaringType Is Me.GetType() Then
+						m_vb6FormDefInstance = Me
+					End If
+				Catch
+				End Try
+			End If
+		End If
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+	End Sub
+	'Form overrides dispose to clean up the component list.
+	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
 #End Region
 	''' <summary>
 	''' Declared without bounds, so this stays Nothing until an array is assigned to it, and
