@@ -4,8 +4,8 @@ Partial Friend Class Form2
     Friend WithEvents GroupBox3 As GroupBox
     Friend WithEvents Button3 As Button
     Friend WithEvents Button4 As Button
-    Friend WithEvents RadioButton1 As RadioButton
-    Friend WithEvents RadioButton2 As RadioButton
+    Public WithEvents RadioButton1 As RadioButton
+    Public WithEvents RadioButton2 As RadioButton
     Friend WithEvents Button5 As Button
     Friend WithEvents Button6 As Button
     Friend WithEvents Button7 As Button

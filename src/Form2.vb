@@ -116,17 +116,17 @@ Partial Friend Class Form2
 	''' handler gets the member's index from the array's GetIndex, so the index each control is
 	''' given decides which entry it acts on.
 	''' </summary>
-	Friend WithEvents Check1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-	Friend WithEvents Check2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-	Friend WithEvents Combo2 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
-	Friend WithEvents Combo3 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
-	Friend WithEvents Combo4 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
-	Friend WithEvents Combo5 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Check1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents Check2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+	Public WithEvents Combo2 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Combo3 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Combo4 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+	Public WithEvents Combo5 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
 	Friend WithEvents Command1 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents Command5 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
 	Friend WithEvents Command7 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
-	Friend WithEvents Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-	Friend WithEvents Text2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents Text2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 	''' <summary>
 	''' Exit is a reserved word in Visual Basic, so this item cannot use that name as a plain
 	''' identifier.
@@ -218,4 +218,20 @@ Partial Friend Class Form2
 	''' it holds Nothing until assigned.
 	''' </summary>
 	Dim btn1_arry() As Button
+
+	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+		Call HelpDisp(eventSender, eventArgs, Me)
+	End Sub
+
+	Private Sub RadioButton1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton1.CheckedChanged
+		If RadioButton1.Checked Then
+			wrtmod = 0
+		End If
+	End Sub
+
+	Private Sub RadioButton2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton2.CheckedChanged
+		If RadioButton2.Checked Then
+			wrtmod = 1
+		End If
+	End Sub
 End Class

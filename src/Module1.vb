@@ -507,6 +507,79 @@ Module Module1
 
         FileClose(1)
     End Sub
+    ''' <summary>
+    ''' Reads VBNETDX.ini from windir in the order IniFileWrt writes it. Returns False, reading
+    ''' nothing, when there is no such file.
+    ''' </summary>
+    Public Function IniFileRd(ByVal fm As Object) As Boolean
+        On Error Resume Next
+        Dim i As Int16
+        Dim t() As String
+        Dim ffnm As String
+        If aviindir Is Nothing Then aviindir = ""
+        If aviotdir Is Nothing Then aviotdir = ""
+        ffnm = windir & "\VBNETDX.ini"
+        If Not System.IO.File.Exists(ffnm) Then Return False
+        FileOpen(1, ffnm, OpenMode.Input)
+        t = IniFileInp(1)
+        For i = 0 To 5
+            t = IniFileInp(8)
+            fm.Check1(i).CheckState = Val(t(0))
+            fm.Check2(i).CheckState = Val(t(1))
+            fm.Text1(i).Text = t(2)
+            fm.Combo2(i).Text = t(3)
+            fm.Combo3(i).Text = t(4)
+            fm.Combo4(i).Text = t(5)
+            fm.Combo5(i).Text = t(6)
+            fm.Text2(i).Text = t(7)
+        Next
+        t = IniFileInp(9)
+        sndmod = Val(t(0))
+        jpgqual = Val(t(1))
+        safemode = Val(t(2))
+        For i = 0 To 5
+            recmode(i) = Val(t(3 + i))
+        Next
+        t = IniFileInp(2)
+        aviindir = t(0)
+        aviotdir = t(1)
+        t = IniFileInp(4)
+        wrtmod = Val(t(0))
+        fpmod = Val(t(1))
+        bitfmtyp = Val(t(2))
+        avidayset = Val(t(3))
+        For i = 0 To 5
+            t = IniFileInp(8)
+            edtrgn(i) = Val(t(0))
+            edtzom(i) = Val(t(1))
+            edtbrt(i) = Val(t(2))
+            edtred(i) = Val(t(3))
+            edtbre(i) = Val(t(4))
+            edtgrn(i) = Val(t(5))
+            edtsw(i) = Val(t(6))
+            colsw(i) = Val(t(7))
+        Next
+        t = IniFileInp(6)
+        atstsw = Val(t(0))
+        attmsw = Val(t(1))
+        atsthh = Val(t(2))
+        atstmm = Val(t(3))
+        atedhh = Val(t(4))
+        atedmm = Val(t(5))
+        FileClose(1)
+        Return True
+    End Function
+    ''' <summary>
+    ''' Reads the next n fields of file 1.
+    ''' </summary>
+    Private Function IniFileInp(ByVal n As Integer) As String()
+        Dim i As Integer
+        Dim t(n - 1) As String
+        For i = 0 To n - 1
+            Input(1, t(i))
+        Next
+        Return t
+    End Function
 
     ''' <summary>
     ''' Reads and discards answers until AnsGet_Rtn returns 0, giving up after 20 calls even if more

@@ -1,0 +1,104 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Runs the tests on one UI thread, starts the capture screen as the program does, and answers
+''' message boxes as a user would.
+''' </summary>
+Friend Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uithread As Thread
+    ''' <summary>The text of the last message box that was answered.</summary>
+    Public Said As String
+
+    Public Sub Run(ByVal body As Action)
+        SyncLock work
+            If uithread Is Nothing Then
+                uithread = New Thread(Sub()
+                                          For Each a As Action In work.GetConsumingEnumerable()
+                                              a()
+                                          Next
+                                      End Sub)
+                uithread.IsBackground = True
+                uithread.SetApartmentState(ApartmentState.STA)
+                uithread.Start()
+            End If
+        End SyncLock
+        Dim err As Exception = Nothing
+        Dim done As New ManualResetEvent(False)
+        work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         err = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.WaitOne()
+        If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
+    End Sub
+
+    Public Function ProgramDir() As String
+        Return IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+    End Function
+
+    ''' <summary>
+    ''' Closes the capture screen if it is open, puts ini beside the program as VBNETDX.ini (none
+    ''' when Nothing), then opens a new capture screen.
+    ''' </summary>
+    Public Function Start(Optional ByVal ini As String = Nothing) As Form1
+        Dim ffnm As String = IO.Path.Combine(ProgramDir(), "VBNETDX.ini")
+        If Form1.DefInstance.Visible Then Form1.DefInstance.Close()
+        File.Delete(ffnm)
+        If ini IsNot Nothing Then File.WriteAllText(ffnm, ini)
+        Form1.DefInstance.Show()
+        Application.DoEvents()
+        File.Delete(ffnm)
+        Return Form1.DefInstance
+    End Function
+
+    ''' <summary>
+    ''' Answers the next message box with result, and keeps its text in Said.
+    ''' </summary>
+    Public Sub Answer(ByVal result As DialogResult)
+        Dim t As New System.Windows.Forms.Timer()
+        t.Interval = 100
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType().Name = "MessageBoxForm" Then
+                                       t.Dispose()
+                                       Said = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                       f.DialogResult = result
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Does act once the program waits for the user again, for example in a modal screen.
+    ''' </summary>
+    Public Sub Later(ByVal act As Action)
+        Dim t As New System.Windows.Forms.Timer()
+        t.Interval = 100
+        AddHandler t.Tick, Sub()
+                               t.Dispose()
+                               act()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Lets the forms run until cond holds, for at most ten seconds.
+    ''' </summary>
+    Public Sub WaitFor(ByVal cond As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until cond()
+            Assert.True(Now < until, "timed out")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
