@@ -223,6 +223,11 @@ Partial Friend Class Form2
 		Call HelpDisp(eventSender, eventArgs, Me)
 	End Sub
 
+	Private Sub Button2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
+		Form1.DefInstance.Enabled = False
+		Form9.DefInstance.Show()
+	End Sub
+
 	Private Sub RadioButton1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioButton1.CheckedChanged
 		If RadioButton1.Checked Then
 			wrtmod = 0

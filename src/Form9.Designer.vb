@@ -551,6 +551,7 @@ Partial Class Form9
         Me._Combo1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._Combo1_0.Size = New System.Drawing.Size(50, 20)
         Me._Combo1_0.TabIndex = 25
+        Me.Combo1.SetIndex(Me._Combo1_0, CType(0, Short))
         '
         '_Combo2_0
         '
@@ -564,6 +565,7 @@ Partial Class Form9
         Me._Combo2_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me._Combo2_0.Size = New System.Drawing.Size(40, 20)
         Me._Combo2_0.TabIndex = 24
+        Me.Combo2.SetIndex(Me._Combo2_0, CType(0, Short))
         '
         '_Combo3_0
         '

@@ -152,9 +152,9 @@ Friend Class Form9
         ChDir(mydir)
 		curdat = DateString
 		
-		cyyyy = Mid(curdat, 1, 4)
-		cmm = Mid(curdat, 6, 2)
-		cdd = Mid(curdat, 9, 2)
+		cyyyy = Mid(curdat, 7, 4)
+		cmm = Mid(curdat, 1, 2)
+		cdd = Mid(curdat, 4, 2)
 		
 		Call cmbdateset(cyyyy, cmm)
         combset(Me._Combo1_0, Me._Combo1_0.Items.Count, cyyyy)
@@ -397,6 +397,7 @@ Friend Class Form9
     End Function
 	
 	Private Sub Form9_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        Form1.DefInstance.Enabled = True
     End Sub
 	
 	Private Sub Command2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click

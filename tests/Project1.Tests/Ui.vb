@@ -59,6 +59,29 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Opens the AVI conversion screen as a user does: 戻る, then AVI作成 on the settings screen,
+    ''' which is then closed.
+    ''' </summary>
+    Public Function OpenForm9() As Form9
+        Dim f As Form1 = Start()
+        Later(Sub()
+                  form2obj.Button2.PerformClick()
+                  form2obj.Close()
+              End Sub)
+        f.Command3.PerformClick()
+        Return Form9.DefInstance
+    End Function
+
+    ''' <summary>
+    ''' A new empty folder for the test's files.
+    ''' </summary>
+    Public Function NewDir() As String
+        Dim d As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ''' <summary>
     ''' Answers the next message box with result, and keeps its text in Said.
     ''' </summary>
     Public Sub Answer(ByVal result As DialogResult)
