@@ -47,7 +47,6 @@ Module Module1
     Public Const CB_SETCURSEL As Short = &H14ES
     Declare Function SendMessageA Lib "user32" (ByVal hwnd As Integer, ByVal msg As Integer, ByVal wpara As Integer, ByVal lpara As Integer) As Integer
     Declare Function SetWindowText Lib "user32" Alias "SetWindowTextA" (ByVal hwnd As Integer, ByVal yxy As String) As Integer
-    Declare Function GetDirName Lib "capdxdll" Alias "GetDirName" (ByVal inidir As String, ByVal fnm As String, ByVal filter_Renamed As String, ByVal wnd As Integer) As Integer
 
     Declare Function GetTempDir Lib "capdxdll" Alias "GetTempDir" (ByVal wnd As Integer) As Integer
     Declare Function StartExec_Set Lib "capdxdll" (ByVal ver As Integer, ByVal rev As Integer) As Integer
@@ -113,11 +112,8 @@ Module Module1
     Declare Function JpgDispCopy Lib "capdxdll.dll" (ByVal typ As Integer) As Integer
     Declare Function DspJpgLib Lib "capdxdll.dll" (ByVal typ As Integer, ByVal jpgdir As String, ByVal jpglib As String, ByVal frame As Integer, ByVal OtWnd As Integer) As Integer
 
-    Declare Function CapToAviConv Lib "capdxdll.dll" (ByVal wnd As Integer, ByVal capfnm As String, ByVal avifnm As String, ByVal dwnd As Integer, ByVal typ As Integer, ByVal frm As Integer, ByVal day_Renamed As Integer) As Integer
     Declare Function CapAviInit Lib "capdxdll.dll" () As Integer
     Declare Function CapAviEnd Lib "capdxdll.dll" () As Integer
-    Declare Function CapAviCancel Lib "capdxdll.dll" () As Integer
-    Declare Function CapAviRtchk Lib "capdxdll.dll" () As Integer
     Declare Function BitMapCnv640 Lib "capdxdll.dll" (ByVal wnd As Integer) As Integer
 
     Public ocxobj As Integer
