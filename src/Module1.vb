@@ -55,29 +55,19 @@ Module Module1
     Declare Function BmptoJpgConvert Lib "capdxdll" (ByVal qualty As Integer) As Integer
     Declare Function BitMapOpen Lib "capdxdll" (ByVal cwnd As Integer, ByVal bmpfnm As String) As Integer
     Declare Function BitMapClose Lib "capdxdll" () As Integer
-    Declare Function BmpFileSend Lib "capdxdll" (ByVal bmpfnm As String) As Integer
-    Declare Function JpgFileSend Lib "capdxdll" (ByVal jpgfnm As String) As Integer
-    Declare Function BmpDisp Lib "capdxdll" (ByVal dspno As Integer) As Integer
     Declare Function BmpFileDisp Lib "capdxdll" (ByVal dspno As Integer, ByVal bfnm As String) As Integer
-    Declare Function BmpScalConv Lib "capdxdll" (ByVal angle As Integer, ByVal scal As Integer) As Integer
-    Declare Function BmpColChange Lib "capdxdll" (ByVal col As Integer, ByVal rcol As Integer, ByVal gcol As Integer, ByVal bcol As Integer) As Integer
-    Declare Function BitDispWindSet Lib "capdxdll" (ByVal dpno As Integer, ByVal dspwnd As Integer) As Integer
     Declare Function BitDispWindReset Lib "capdxdll" (ByVal dpno As Integer) As Integer
     Declare Function BmpDispReset Lib "capdxdll" (ByVal dpno As Integer) As Integer
     Declare Function BmpDispCopy Lib "capdxdll" (ByVal fno As Integer, ByVal tno As Integer) As Integer
     Declare Function ClickMessageSend Lib "capdxdll" Alias "ClickMessageSend" (ByVal wnd As Integer) As Integer
-    Declare Function Bmp_Mapview_Open Lib "CAPDXDLL.dll" Alias "Bmp_Mapview_Open" (ByVal ver As Integer, ByVal rev As Integer) As Integer
-    Declare Function Bmp_Mapview_Close Lib "capdxdll" Alias "Bmp_Mapview_Close" () As Integer
     Declare Function SetBitMapView Lib "capdxdll" () As Integer
     Declare Function ClsBitMapView Lib "capdxdll" Alias "ClsBitMapView" () As Integer
     Declare Function LokBitMapView Lib "capdxdll" () As Integer
     Declare Function UlkBitMapView Lib "capdxdll" () As Integer
-    Declare Function JpgWrtLib Lib "capdxdll" (ByVal jpgfnm As String, ByVal uno As Integer, ByVal hzk As String, ByVal typ As Integer) As Integer
     Declare Function GetUsbDevice Lib "usbdxdll.dll" Alias "GetUsbDevice" () As Integer
     Declare Function GetUsbName Lib "usbdxdll.dll" Alias "GetUsbName" (ByVal no As Integer, ByVal bf() As Byte) As Integer
     Declare Function DspComboChk Lib "usbdxdll.dll" Alias "DspComboChk" (ByVal wnd As Integer, ByVal idx As String) As Integer
     Declare Function DspComboGet Lib "usbdxdll.dll" Alias "DspComboGet" (ByVal wnd As Integer, ByVal idx As String) As Integer
-    Declare Function PreViewFmtSet Lib "usbdxdll.dll" Alias "PreViewFmtSet" (ByVal fmt As Integer, ByVal cmp As Integer) As Integer
     Declare Function GetPreBmpWidth Lib "usbdxdll.dll" Alias "GetPreBmpWidth" () As Integer
     Declare Function GetPreBmpHight Lib "usbdxdll.dll" Alias "GetPreBmpHight" () As Integer
     Declare Function GetPreBmpComp Lib "usbdxdll.dll" Alias "GetPreBmpComp" () As Integer
@@ -98,7 +88,6 @@ Module Module1
     Declare Function CaptureGo Lib "usbdxdll.dll" Alias "CaptureGo" (ByVal dwnd As Integer, ByVal cwnd As Integer, ByVal p2 As Integer, ByVal p3 As Integer) As Integer
     Declare Function SetCapWind Lib "usbdxdll.dll" Alias "SetCapWind" (ByVal dwnd As Integer, ByVal cwnd As Integer) As Integer
     Declare Function WriteBmp Lib "usbdxdll.dll" Alias "WriteBmp" (ByVal usbno As Integer, ByVal bfnm As String) As Integer
-    Declare Function WriteMapView Lib "usbdxdll.dll" Alias "WriteMapView" (ByVal usbno As Integer) As Integer
     Declare Function WriteMapCls Lib "usbdxdll.dll" Alias "WriteMapCls" () As Integer
     Declare Function AnsGet_Rtn Lib "usbdxdll.dll" Alias "AnsGet_Rtn" (ByVal bf() As Byte) As Integer
     Public Const HELP_QUIT As Integer = 2

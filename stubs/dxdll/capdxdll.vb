@@ -3,6 +3,7 @@
 Option Strict Off
 Option Explicit On
 Imports System.Drawing
+Imports System.Collections.Generic
 Imports System.Drawing.Imaging
 Imports System.IO
 Imports System.Text
@@ -13,6 +14,9 @@ Public Module capdxdll
     ''' <summary>Conversion state for CapAviRtchk: 0 converting, 1 finished, 2 failed, 3 cancelled.</summary>
     Private avists As Integer
     Private avicancel As Boolean
+    ''' <summary>The map view: the current bitmap, shared with usbdxdll.</summary>
+    Friend mapview As Bitmap
+    Private dispwnd As New Dictionary(Of Integer, PictureBox)
 
     ''' <summary>
     ''' Backslashes to slashes, as MONO_IOMAP does for the program's own file calls.
@@ -62,6 +66,116 @@ Public Module capdxdll
     ''' </summary>
     Public Function CapAviCancel() As Integer
         avicancel = True
+        Return 0
+    End Function
+
+    Public Function Bmp_Mapview_Open(ByVal ver As Integer, ByVal rev As Integer) As Integer
+        mapviewset(New Bitmap(640, 480))
+        Return 0
+    End Function
+
+    Public Function Bmp_Mapview_Close() As Integer
+        mapviewset(Nothing)
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Makes bmp the map view, freeing the one before.
+    ''' </summary>
+    Friend Sub mapviewset(ByVal bmp As Bitmap)
+        If mapview IsNot Nothing Then mapview.Dispose()
+        mapview = bmp
+    End Sub
+
+    ''' <summary>
+    ''' Turns the map view by (angle - 18) * 10 degrees and enlarges it (11 - scal) times about its
+    ''' centre, keeping its size.
+    ''' </summary>
+    Public Function BmpScalConv(ByVal angle As Integer, ByVal scal As Integer) As Integer
+        Dim w As Integer = mapview.Width
+        Dim h As Integer = mapview.Height
+        Dim bmp As New Bitmap(w, h)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.TranslateTransform(w / 2, h / 2)
+            g.RotateTransform((angle - 18) * 10)
+            g.ScaleTransform(11 - scal, 11 - scal)
+            g.TranslateTransform(-w / 2, -h / 2)
+            g.DrawImage(mapview, 0, 0, w, h)
+        End Using
+        mapviewset(bmp)
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Brightness times (21 - col) / 20, and red, green and blue each times its value / 10.
+    ''' </summary>
+    Public Function BmpColChange(ByVal col As Integer, ByVal rcol As Integer, ByVal gcol As Integer, ByVal bcol As Integer) As Integer
+        Dim b As Single = (21 - col) / 20
+        Dim m As New ColorMatrix()
+        m.Matrix00 = b * rcol / 10
+        m.Matrix11 = b * gcol / 10
+        m.Matrix22 = b * bcol / 10
+        Dim bmp As New Bitmap(mapview.Width, mapview.Height)
+        Using g As Graphics = Graphics.FromImage(bmp), attr As New ImageAttributes()
+            attr.SetColorMatrix(m)
+            g.DrawImage(mapview, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, bmp.Width, bmp.Height, GraphicsUnit.Pixel, attr)
+        End Using
+        mapviewset(bmp)
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Display dpno is the picture box whose handle is dspwnd.
+    ''' </summary>
+    Public Function BitDispWindSet(ByVal dpno As Integer, ByVal dspwnd As Integer) As Integer
+        dispwnd(dpno) = Control.FromHandle(New IntPtr(dspwnd))
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Shows the map view in display dspno, scaled to the box.
+    ''' </summary>
+    Public Function BmpDisp(ByVal dspno As Integer) As Integer
+        Dim pic As PictureBox = dispwnd(dspno)
+        Dim old As Image = pic.Image
+        pic.Image = New Bitmap(mapview, pic.ClientSize)
+        If old IsNot Nothing Then old.Dispose()
+        Return 0
+    End Function
+
+    Public Function BmpFileSend(ByVal bmpfnm As String) As Integer
+        mapview.Save(unixpath(bmpfnm), ImageFormat.Bmp)
+        Return 0
+    End Function
+
+    Public Function JpgFileSend(ByVal jpgfnm As String) As Integer
+        mapview.Save(unixpath(jpgfnm), ImageFormat.Jpeg)
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Appends the map view to the recording file jpgfnm as one record: its size, the caption hzk
+    ''' in 64 bytes, and the JPEG of quality typ (0: the encoder's default). uno is not used.
+    ''' </summary>
+    Public Function JpgWrtLib(ByVal jpgfnm As String, ByVal uno As Integer, ByVal hzk As String, ByVal typ As Integer) As Integer
+        Dim ms As New MemoryStream()
+        If typ = 0 Then
+            mapview.Save(ms, ImageFormat.Jpeg)
+        Else
+            Dim prm As New EncoderParameters(1)
+            prm.Param(0) = New EncoderParameter(Imaging.Encoder.Quality, CLng(typ))
+            mapview.Save(ms, Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid), prm)
+        End If
+        Dim caption(63) As Byte
+        Dim text() As Byte = Encoding.UTF8.GetBytes(hzk)
+        For i As Integer = 0 To 63
+            caption(i) = If(i < text.Length, text(i), CByte(32))
+        Next
+        Using wr As New BinaryWriter(New FileStream(unixpath(jpgfnm), FileMode.Append, FileAccess.Write, FileShare.ReadWrite))
+            wr.Write(CInt(ms.Length))
+            wr.Write(caption)
+            wr.Write(ms.ToArray())
+        End Using
         Return 0
     End Function
 

@@ -27,11 +27,7 @@ Public Class ConversionTests
         f.TextBox7.Text = dir
         f.Text5.Text = avidir
         f.RadioButton11.PerformClick()
-        f._Combo1_0.Text = "2026"
-        f._Combo2_0.Text = "03"
-        f.ComboBox1.Text = "03"
-        f._Combo3_0.Text = "10"
-        f._Combo3_1.Text = "10"
+        Ui.SetRange(f, "2026", "03", "10", "03", "10")
         f.Command2.PerformClick()
         f._Command9_0.PerformClick()
         Return f

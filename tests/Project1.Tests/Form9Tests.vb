@@ -5,14 +5,6 @@ Public Class Form9Tests
         File.WriteAllBytes(IO.Path.Combine(dir, name), New Byte(size - 1) {})
     End Sub
 
-    Private Shared Sub SetRange(ByVal f As Form9, ByVal y As String, ByVal m As String, ByVal d As String, ByVal em As String, ByVal ed As String)
-        f._Combo1_0.Text = y
-        f._Combo2_0.Text = m
-        f.ComboBox1.Text = em
-        f._Combo3_0.Text = d
-        f._Combo3_1.Text = ed
-    End Sub
-
     Private Shared Function Rows(ByVal f As Form9) As String()
         Return f.List1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
     End Function
@@ -82,7 +74,7 @@ Public Class Form9Tests
                    Dim f As Form9 = Ui.OpenForm9()
                    f.TextBox7.Text = dir
                    f.RadioButton11.PerformClick()
-                   SetRange(f, "2026", "03", "10", "03", "11")
+                   Ui.SetRange(f, "2026", "03", "10", "03", "11")
                    f.Command2.PerformClick()
                    Assert.Equal({"  1 WEBSAV0_20260310_0900.cap       2 KB", "  2 WEBSAV0_20260310_1330.cap       1 KB", "  3 WEBSAV0_20260311_0815.cap      12 KB"}, Rows(f))
                    Assert.Equal(" 3 件", f.Text3.Text)
@@ -119,7 +111,7 @@ Public Class Form9Tests
                    Dim f As Form9 = Ui.OpenForm9()
                    f.TextBox7.Text = dir
                    f.RadioButton11.PerformClick()
-                   SetRange(f, "2026", "12", "31", "01", "01")
+                   Ui.SetRange(f, "2026", "12", "31", "01", "01")
                    f.Command2.PerformClick()
                    Assert.Equal(2, f.List1.Items.Count)
 
@@ -128,7 +120,7 @@ Public Class Form9Tests
                    For h = 0 To 100
                        MakeFile(dir, "WEBSAV0_202603" & Format(10 + h \ 24, "00") & "_" & Format(h Mod 24, "00") & "00.cap", 1)
                    Next
-                   SetRange(f, "2026", "03", "10", "03", "20")
+                   Ui.SetRange(f, "2026", "03", "10", "03", "20")
                    f.Command2.PerformClick()
                    Assert.Equal(100, f.List1.Items.Count)
                    Assert.Contains("検索ファイルが100件を以上です", f.Text13.Text)

@@ -73,6 +73,17 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Chooses the search range y/m/d to em/ed on Form9.
+    ''' </summary>
+    Public Sub SetRange(ByVal f As Form9, ByVal y As String, ByVal m As String, ByVal d As String, ByVal em As String, ByVal ed As String)
+        f._Combo1_0.Text = y
+        f._Combo2_0.Text = m
+        f.ComboBox1.Text = em
+        f._Combo3_0.Text = d
+        f._Combo3_1.Text = ed
+    End Sub
+
+    ''' <summary>
     ''' A new empty folder for the test's files.
     ''' </summary>
     Public Function NewDir() As String
@@ -111,6 +122,14 @@ Friend Module Ui
                                act()
                            End Sub
         t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Raises an event of a control or timer as a user's click or the clock would, through its
+    ''' protected On method (OnClick, OnTick).
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal onMethod As String)
+        target.GetType().GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>
