@@ -94,7 +94,7 @@ Public Class CaptureTests
     <Fact>
     Public Sub KakouTurnsAndShikichouDarkensTheShownFrame()
         Ui.Run(Sub()
-                   Dim f As Form1 = Cameras({"", ""})
+                   Dim f As Form1 = Cameras({Ui.NewDir(), Ui.NewDir()})
                    form2obj.Check2(0).Checked = False
                    f.Command4.PerformClick()
                    Dim shown = Function() CType(f.Picture1(0).Image, Drawing.Bitmap)
@@ -167,7 +167,7 @@ Public Class CaptureTests
     <Fact>
     Public Sub ReturnAndClosingStopCapture()
         Ui.Run(Sub()
-                   Dim f As Form1 = Cameras({"", ""})
+                   Dim f As Form1 = Cameras({Ui.NewDir(), Ui.NewDir()})
                    f.Command4.PerformClick()
                    Ui.Later(Sub() form2obj.Close())
                    f.Command3.PerformClick()
