@@ -147,10 +147,10 @@ Public Class ConversionTests
                    File.WriteAllText(chosen, "")
                    Dim f As Form9 = Ui.OpenForm9()
                    For Each pair In {Tuple.Create(f.Button1, f.TextBox7), Tuple.Create(f.Command6, f.Text5)}
-                       pair.Item2.Text = "before"
+                       pair.Item2.Text = dir
                        Ui.Later(Sub() FileDialog("Cancel", ""))
                        pair.Item1.PerformClick()
-                       Assert.Equal("before", pair.Item2.Text)
+                       Assert.Equal(dir, pair.Item2.Text)
                        Ui.Later(Sub() FileDialog("Open", chosen))
                        pair.Item1.PerformClick()
                        Assert.Equal(dir.Replace("/", "\") & "\", pair.Item2.Text)
