@@ -320,12 +320,11 @@ Module Module1
         FileClose(1)
         capdir = Path(idx) & "CAPDIR"
         Dim hdir As String = capdir & "\*.*"
-        ' An existing CAPDIR is removed with everything inside it; only a missing one is created.
+        ' An existing CAPDIR is removed with everything inside it, then CAPDIR is made again empty.
         If System.IO.Directory.Exists(capdir) Then
             System.IO.Directory.Delete(capdir, True)
-        Else
-            MkDir(capdir)
         End If
+        MkDir(capdir)
 
     End Sub
 
@@ -592,7 +591,7 @@ Module Module1
         ' The scan starts at the second-to-last character, so a final backslash is ignored:
         ' "C:\a\" gives "C:\". The result keeps the backslash where the scan stopped.
         p = ln - 1
-        For i = 1 To ln
+        For i = 1 To ln - 1
             If Mid(nm, p, 1) = "\" Then
                 nw = Left(nm, p)
                 GoTo skp1

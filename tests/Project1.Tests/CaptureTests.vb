@@ -50,6 +50,7 @@ Public Class CaptureTests
                        Assert.Matches("^\d{4}/\d\d/\d\d \d\d:\d\d:\d\d$", f.Text1(i).Text)
                        Dim ctl() As Byte = File.ReadAllBytes(IO.Path.Combine(sends(i), "cap.ctl"))
                        Assert.Equal({0, 0}, {BitConverter.ToInt16(ctl, 0), BitConverter.ToInt16(ctl, 2)})
+                       Assert.True(Directory.Exists(IO.Path.Combine(sends(i), "CAPDIR")))
                        For Each n As String In {"cap0.bmp", "cap1.bmp"}
                            Using bmp As New Drawing.Bitmap(IO.Path.Combine(sends(i), n))
                                Assert.Equal(320, bmp.Width)
