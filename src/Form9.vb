@@ -234,12 +234,15 @@ Friend Class Form9
             mxdy = 31
         End If
 
-        ' Both day lists are sized from the start year and month, so the end-day choices follow
-        ' the start month's length.
+        ' The start-day list is sized from the start year and month. The end-day list always holds
+        ' 31 days, since the end month is chosen apart; the search cuts the end day to its month.
         Me._Combo3_0.Items.Clear()
         Me._Combo3_1.Items.Clear()
         For i = 1 To mxdy
             Me._Combo3_0.Items.Add(Microsoft.VisualBasic.Right("00" & Str(100 + i), 2))
+            Me._Combo3_1.Items.Add(Microsoft.VisualBasic.Right("00" & Str(100 + i), 2))
+        Next i
+        For i = mxdy + 1 To 31
             Me._Combo3_1.Items.Add(Microsoft.VisualBasic.Right("00" & Str(100 + i), 2))
         Next i
 

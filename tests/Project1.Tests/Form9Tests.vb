@@ -40,7 +40,7 @@ Public Class Form9Tests
     End Sub
 
     <Fact>
-    Public Sub OpeningPreselectsTodayAndTheDayListsFollowTheStartMonth()
+    Public Sub OpeningPreselectsTodayAndTheStartDayListFollowsTheStartMonth()
         Ui.Run(Sub()
                    Dim f As Form9 = Ui.OpenForm9()
                    Assert.Equal(Today.ToString("yyyy"), f._Combo1_0.Text)
@@ -52,7 +52,7 @@ Public Class Form9Tests
                    f._Combo1_0.Text = "2028"
                    f._Combo2_0.Text = "02"
                    Assert.Equal(29, f._Combo3_0.Items.Count)
-                   Assert.Equal(29, f._Combo3_1.Items.Count)
+                   Assert.Equal(31, f._Combo3_1.Items.Count)
                    f._Combo1_0.Text = "2027"
                    Assert.Equal(28, f._Combo3_0.Items.Count)
                    Assert.Equal("15", f._Combo3_0.Text)
