@@ -402,9 +402,7 @@ Module Module1
         Call DspComboChk(wnd, txt)
     End Sub
     Public Function combget(ByRef wnd As Integer, ByRef txt As String) As Integer
-        Dim idx As Integer
-        idx = DspComboGet(wnd, txt)
-        Return idx
+        Return DspComboGet(wnd, txt)
     End Function
     ''' <summary>
     ''' Val reads the leading number of dt, so "12ab" is 12 and text with no number is 0. That value
@@ -433,13 +431,11 @@ Module Module1
         Dim msgdata As String
         Dim ww As Object
         Dim ffnm As String
-        ' The file goes to windir under a literal name. cap_fnm holds the same name but is not
-        ' used here, so changing the constant alone does not move the file.
-        msgdata = windir & "\VBNETDX.ini" & vbCrLf
+        msgdata = windir & "\" & cap_fnm & vbCrLf
         msgdata = msgdata & "を保存しますか？"
         ww = MsgBox(msgdata, vbYesNo)
         If ww = MsgBoxResult.No Then Exit Sub
-        ffnm = windir & "\VBNETDX.ini"
+        ffnm = windir & "\" & cap_fnm
         FileOpen(1, ffnm, OpenMode.Output)
         WriteLine(1, capdspver)
         For i = 0 To 5
@@ -502,7 +498,7 @@ Module Module1
         Dim ffnm As String
         If aviindir Is Nothing Then aviindir = ""
         If aviotdir Is Nothing Then aviotdir = ""
-        ffnm = windir & "\VBNETDX.ini"
+        ffnm = windir & "\" & cap_fnm
         If Not System.IO.File.Exists(ffnm) Then Return False
         FileOpen(1, ffnm, OpenMode.Input)
         t = IniFileInp(1)
