@@ -143,8 +143,7 @@ Friend Class Form9
         Else
             cnvdir = aviotdir
         End If
-        Me.Text = Me.Text & _
-           " WEBカメラ VB.NET Caputure版 5.0"
+        Me.Text = Me.Text & Prog_Title
 		If formcolsw = 0 Then formcol = System.Drawing.ColorTranslator.ToOle(Me.BackColor)
 		If backcolsw = 0 Then backcol = System.Drawing.ColorTranslator.ToOle(Text3.BackColor)
 
@@ -276,9 +275,9 @@ Friend Class Form9
                 Dim rhh As Integer
                 Dim rmin As Integer
 
-                ryyyy = Val(wdate.Year)
-                rmm = Val(wdate.Month)
-                rdd = Val(wdate.Day)
+                ryyyy = wdate.Year
+                rmm = wdate.Month
+                rdd = wdate.Day
                 rhh = wtime.Hour
                 rmin = wtime.Minute
                 ' In LIB mode the output name is the source name up to its first dot, then hzkset
@@ -373,7 +372,7 @@ Friend Class Form9
     Public Sub msgdsp(ByVal msg As String)
         ' Each log line is "[time] message" followed by CR LF, and lines are appended to the whole
         ' existing text.
-        Me.Text13.Text = Me.Text13.Text & "[" & TimeString & "] " & msg & Chr(13) & Chr(10)
+        Me.Text13.Text = Me.Text13.Text & "[" & TimeString & "] " & msg & vbCrLf
         Exit Sub
     End Sub
     ''' <summary>
@@ -629,8 +628,7 @@ Friend Class Form9
 		Dim ret As Integer
 
 		ret = MsgBox("AVI変換処理を中止しますか", MsgBoxStyle.YesNo)
-		' 6 is the Yes result of MsgBox.
-		If ret = 6 Then
+		If ret = MsgBoxResult.Yes Then
 			ret = CapAviCancel()
 		End If
 		avicancel = 1
